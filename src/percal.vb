@@ -113,7 +113,7 @@ Public Class percal
                         lblONM.Text = CStr(Decimal.Round(FTorq, 1))
                         lblOKG.Text = CStr(Decimal.Round(CDec(FTorq / 9.807), 1))
                         lblOFT.Text = CStr(Decimal.Round(CDec(FTorq / 1.356), 1))
-                        lblOIP.Text = CStr(Decimal.Round(CDec(FTorq * 8.651), 1))
+                        lblOIP.Text = CStr(Decimal.Round(CDec(FTorq * 8.851), 1))
 
                     ElseIf stFTrq = "kg-F" Then
                         lblONM.Text = CStr(Decimal.Round(CDec(FTorq * 9.807), 1))
@@ -128,8 +128,8 @@ Public Class percal
                         lblOIP.Text = CStr(Decimal.Round(CDec(FTorq * 12.0), 1))
 
                     ElseIf stFTrq = "in-P" Then
-                        lblONM.Text = CStr(Decimal.Round(CDec(FTorq / 8.651), 1))
-                        lblOKG.Text = CStr(Decimal.Round(CDec(FTorq / 86.6), 1))
+                        lblONM.Text = CStr(Decimal.Round(CDec(FTorq / 8.851), 1))
+                        lblOKG.Text = CStr(Decimal.Round(CDec(FTorq / 86.8), 1))
                         lblOFT.Text = CStr(Decimal.Round(CDec(FTorq / 12.0), 1))
                         lblOIP.Text = CStr(FTorq)
 
