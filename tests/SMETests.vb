@@ -1,5 +1,3 @@
-Imports Motorcyclopedia
-
 Public Class SMETests
     Implements IDisposable
 

@@ -1,5 +1,3 @@
-Imports Motorcyclopedia
-
 Public Class percalTests
     Implements IDisposable
 
