@@ -14,9 +14,7 @@ Public Class SME
             'the error message is either fired by this or the IF statement below.
         Else
 
-            ' The string from the selected item is stored as a Char array. Select Case still
-            ' matches it against the string labels below as text.
-            Dim key() As Char
+            Dim key As String
             ' SelectedItem is Nothing when no list entry is selected, for example after the user
             ' types into the box. Convert.ToString then returns an empty string, which matches no
             ' Case and reaches Case Else.
