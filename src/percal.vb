@@ -34,7 +34,7 @@ Public Class percal
             Try
                 ' The parsed value is thrown away; this only tests that the text converts. The
                 ' bare Catch also covers values too large for Decimal.
-                Dim i As Decimal = Decimal.Parse(txtPower.Text)
+                Decimal.Parse(txtPower.Text)
             Catch
                 MessageBox.Show("Power must be a numeric value", "Input Format Error")
                 txtPower.Focus()
@@ -47,7 +47,7 @@ Public Class percal
                 txtTorq.Focus()
             Else
                 Try
-                    Dim j As Decimal = Decimal.Parse(txtTorq.Text)
+                    Decimal.Parse(txtTorq.Text)
                 Catch
                     MessageBox.Show("Torque must be a numeric value", "Input Format Error")
                     txtTorq.Focus()
