@@ -60,9 +60,9 @@ Public Class percal
                 ' The string converts to Decimal implicitly; the parse checks above are what keep
                 ' this from throwing.
                 FPow = txtPower.Text
-                Dim stFPs As String
+                Dim stPowerUnit As String
                 FTorq = txtTorq.Text
-                Dim stFTrq As String
+                Dim stTorqueUnit As String
 
                 If cbPower.Text = "" Then
                     MessageBox.Show("Please select a Power Unit", "Selection Error")
@@ -72,8 +72,8 @@ Public Class percal
                     cbTorque.Focus()
                 Else
 
-                    stFPs = CStr(cbPower.SelectedItem)
-                    If stFPs = "KW" Then
+                    stPowerUnit = CStr(cbPower.SelectedItem)
+                    If stPowerUnit = "KW" Then
                         lblPKW.Text = CStr(FPow)
                         ' The Double factor makes the result Double, so CDec brings it back to
                         ' Decimal for rounding. Example: 10 KW gives 13.4 HP, 12.1 BHP and 13.6
@@ -83,20 +83,20 @@ Public Class percal
                         lblPBHP.Text = CStr(Decimal.Round(CDec(FPow / 0.745 - 0.1 * (FPow / 0.745)), 1))
                         lblPPS.Text = CStr(Decimal.Round(CDec(FPow / 0.735), 1))
 
-                    ElseIf stFPs = "HP" Then
+                    ElseIf stPowerUnit = "HP" Then
                         lblPKW.Text = CStr(Decimal.Round(CDec(FPow * 0.745), 1))
                         lblPHP.Text = CStr(FPow)
                         lblPBHP.Text = CStr(Decimal.Round(CDec(FPow - 0.1 * FPow), 1))
                         lblPPS.Text = CStr(Decimal.Round(CDec(FPow / 0.986), 1))
 
-                    ElseIf stFPs = "BHP" Then
+                    ElseIf stPowerUnit = "BHP" Then
                         ' HP is taken as BHP plus 10 percent, so 10 BHP gives 11 HP.
                         lblPKW.Text = CStr(Decimal.Round(CDec((FPow + 0.1 * FPow) * 0.745), 1))
                         lblPHP.Text = CStr(Decimal.Round(CDec(FPow + 0.1 * FPow), 1))
                         lblPBHP.Text = CStr(FPow)
                         lblPPS.Text = CStr(Decimal.Round(CDec((FPow + 0.1 * FPow) / 0.986), 1))
 
-                    ElseIf stFPs = "PS" Then
+                    ElseIf stPowerUnit = "PS" Then
                         lblPKW.Text = CStr(Decimal.Round(CDec(FPow * 0.735), 1))
                         lblPHP.Text = CStr(Decimal.Round(CDec(FPow * 0.986), 1))
                         lblPBHP.Text = CStr(Decimal.Round(CDec(FPow * 0.986 - 0.1 * (FPow * 0.986)), 1))
@@ -108,26 +108,26 @@ Public Class percal
                         MessageBox.Show("Please chose a unit of Measurement and enter a Powervalue.", "Input Error")
                     End If
 
-                    stFTrq = CStr(cbTorque.SelectedItem)
-                    If stFTrq = "NM" Then
+                    stTorqueUnit = CStr(cbTorque.SelectedItem)
+                    If stTorqueUnit = "NM" Then
                         lblONM.Text = CStr(Decimal.Round(FTorq, 1))
                         lblOKG.Text = CStr(Decimal.Round(CDec(FTorq / 9.807), 1))
                         lblOFT.Text = CStr(Decimal.Round(CDec(FTorq / 1.356), 1))
                         lblOIP.Text = CStr(Decimal.Round(CDec(FTorq * 8.851), 1))
 
-                    ElseIf stFTrq = "kg-F" Then
+                    ElseIf stTorqueUnit = "kg-F" Then
                         lblONM.Text = CStr(Decimal.Round(CDec(FTorq * 9.807), 1))
                         lblOKG.Text = CStr(Decimal.Round(FTorq, 1))
                         lblOFT.Text = CStr(Decimal.Round(CDec(FTorq * 7.233), 1))
                         lblOIP.Text = CStr(Decimal.Round(CDec(FTorq * 86.8), 1))
 
-                    ElseIf stFTrq = "ft-P" Then
+                    ElseIf stTorqueUnit = "ft-P" Then
                         lblONM.Text = CStr(Decimal.Round(CDec(FTorq * 1.356), 1))
                         lblOKG.Text = CStr(Decimal.Round(CDec(FTorq / 7.233), 1))
                         lblOFT.Text = CStr(FTorq)
                         lblOIP.Text = CStr(Decimal.Round(CDec(FTorq * 12.0), 1))
 
-                    ElseIf stFTrq = "in-P" Then
+                    ElseIf stTorqueUnit = "in-P" Then
                         lblONM.Text = CStr(Decimal.Round(CDec(FTorq / 8.851), 1))
                         lblOKG.Text = CStr(Decimal.Round(CDec(FTorq / 86.8), 1))
                         lblOFT.Text = CStr(Decimal.Round(CDec(FTorq / 12.0), 1))
